@@ -197,8 +197,8 @@ Partial Class MainForm
         '
         'KTY81DataBindingSource
         '
-        Me.KTY81DataBindingSource.DataMember = "KTYDataSet"
         Me.KTY81DataBindingSource.DataSource = Me.KTY81_XBindingSource
+        Me.KTY81DataBindingSource.DataMember = "KTYDataSet"
         '
         'TabControl1
         '

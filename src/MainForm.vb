@@ -13,6 +13,11 @@ Public Class MainForm
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.KTYDataset.ReadXml("KTYData.xml")
+            ' The child list follows the new rows only after a reset, and the grid maps its columns
+            ' only when its DataSource is set.
+            Me.KTY81_XBindingSource.ResetBindings(False)
+            Me.KTY81DataDataGridView.DataSource = Nothing
+            Me.KTY81DataDataGridView.DataSource = Me.KTY81DataBindingSource
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
@@ -176,9 +181,9 @@ Public Class MainForm
         RowCount = tmpValue - FirstValue
 
         ' Example: first 1000, last 2000, 11 rows, all multiples of 10: Divider = CInt(1000 / 10)
-        ' = 100 and BaseValue = 1050. Row 0 gets 1000, row 1 gets 1050, row 2 gets 1150. If every
-        ' row is off the 10 grid, the divisor is zero and CInt overflows.
-        Divider = CInt(RowCount / (TempCount - OddCount))
+        ' = 100 and BaseValue = 1050. Row 0 gets 1000, row 1 gets 1050, row 2 gets 1150. If only
+        ' one row is on the 10 grid, the divisor is zero and CInt overflows.
+        Divider = CInt(RowCount / (TempCount - OddCount - 1))
         BaseValue = CInt(Divider / 2) + FirstValue
         ds.Tables(TableName).Rows(0).Item(ResultName) = FirstValue
         For i As Integer = 1 To ds.Tables(TableName).Rows.Count - 1

@@ -1,0 +1,103 @@
+Public Class MainFormTests
+
+    <Fact>
+    Public Sub LoadsTheShippedSensorAndTheAboutText()
+        Using form As KTY81.MainForm = Open(Shipped)
+            Assert.Equal("KTY81-110", form.KTYDataset.KTY81_X(0).Name)
+            Assert.Equal(24, form.KTYDataset.KTY81Data.Count)
+            Assert.Equal("of 1", form.BindingNavigatorCountItem.Text)
+            Assert.Equal(-55, form.KTY81DataDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn1").Value)
+            Assert.Equal(2211, form.KTY81DataDataGridView.Rows(23).Cells("DataGridViewTextBoxColumn4").Value)
+            Assert.Contains("KTYData.xml", form.TextBox1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CalculateGivesRlRsAndRp()
+        Using form As KTY81.MainForm = Open(Data(Sensor(1, "S"), Row(1, 0, 1000), Row(1, 50, 1500), Row(1, 100, 2100)))
+            Calculate(form, 0, 1, 2)
+            Assert.Equal(4500, CDbl(form.tbRl.Text), 6)
+            Assert.Equal(3750, CDbl(form.tbRs.Text), 6)
+            Assert.Equal(-22500, CDbl(form.tbRp.Text), 6)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RbMidwayGivesAnInfiniteRl()
+        Using form As KTY81.MainForm = Open(Data(Sensor(1, "S"), Row(1, 0, 1000), Row(1, 50, 1500), Row(1, 100, 2000)))
+            Calculate(form, 0, 1, 2)
+            Assert.True(Double.IsPositiveInfinity(CDbl(form.tbRl.Text)))
+            Assert.Equal(5000, CDbl(form.tbRs.Text), 6)
+            Assert.Equal(-5000, CDbl(form.tbRp.Text), 6)
+        End Using
+    End Sub
+
+    'Ra 0, Rb 50, Rc 100 on the shipped sensor, then Draw.
+    Private Function Drawn() As KTY81.MainForm
+        Dim form As KTY81.MainForm = Open(Shipped)
+        Calculate(form, 6, 12, 17)
+        ShowTab(form, form.TabPage3)
+        form.btDraw.PerformClick()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub DrawPlotsTheCurvesAndFillsRLin()
+        Using form As KTY81.MainForm = Drawn()
+            Assert.Empty(form.KTYDataset.KTY81Data.Select("RLin IS NULL"))
+            Dim surface As NPlot.Windows.PlotSurface2D = form.PlotSurface2D1
+            surface.SmoothingMode = Drawing2D.SmoothingMode.None
+            Using picture As New Bitmap(surface.Width, surface.Height)
+                surface.DrawToBitmap(picture, New Rectangle(Point.Empty, surface.Size))
+                Dim colours As New HashSet(Of Integer)
+                For x As Integer = 0 To picture.Width - 1
+                    For y As Integer = 0 To picture.Height - 1
+                        colours.Add(picture.GetPixel(x, y).ToArgb())
+                    Next
+                Next
+                For Each plotted As Color In {Color.Yellow, Color.Red, Color.Green}
+                    Assert.Contains(plotted.ToArgb(), colours)
+                Next
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MouseOverThePlotShowsItsCoordinates()
+        Using form As KTY81.MainForm = Drawn()
+            Dim move As MethodInfo = GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance)
+            move.Invoke(form.PlotSurface2D1, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0)})
+            Assert.Equal("-55", form.lbXAxis.Text)
+            Assert.True(CDbl(form.lblYAxis.Text) >= 2211)
+            move.Invoke(form.PlotSurface2D1, {New MouseEventArgs(MouseButtons.None, 0, form.PlotSurface2D1.Width, form.PlotSurface2D1.Height, 0)})
+            Assert.Equal("150", form.lbXAxis.Text)
+            Assert.True(CDbl(form.lblYAxis.Text) < 490)
+        End Using
+    End Sub
+
+    'A straight line rising one step of (2211 - 490) / 20 per 10 degrees, midway at 25,
+    'shifted through Rb's 1209 at 50.
+    <Fact>
+    Public Sub RLinRisesInEqualStepsThroughRb()
+        Using form As KTY81.MainForm = Drawn()
+            Dim rlin As New Dictionary(Of Integer, Integer)
+            For Each r As KTY81.DataSet1.KTY81DataRow In form.KTYDataset.KTY81Data
+                rlin(r.Temperature) = r.RLin
+            Next
+            Assert.Equal({306, 349, 951, 994, 1037, 1209, 2069}, {rlin(-55), rlin(-50), rlin(20), rlin(25), rlin(30), rlin(50), rlin(150)})
+        End Using
+    End Sub
+
+    'The draw data stop at the first failure and keep the rows before it.
+    <Fact>
+    Public Sub DrawDataSwallowFailures()
+        Using form As KTY81.MainForm = Open(Data(Sensor(1, "S"), Row(1, 0, 1000), Row(1, 10, Nothing), Row(1, 20, 1200)))
+            form.tbRl.Text = ""
+            Assert.Equal(0, CType(CallPrivate(form, "GetDrawDataRl"), DataSet).Tables("Werte").Rows.Count)
+            form.tbRl.Text = "4500"
+            Assert.Equal(1, CType(CallPrivate(form, "GetDrawDataRl"), DataSet).Tables("Werte").Rows.Count)
+            Assert.Equal(0, CType(CallPrivate(form, "GetDrawDataRsRp"), DataSet).Tables("Werte").Rows.Count)
+        End Using
+    End Sub
+End Class
