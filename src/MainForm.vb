@@ -18,6 +18,10 @@ Public Class MainForm
             Me.KTY81_XBindingSource.ResetBindings(False)
             Me.KTY81DataDataGridView.DataSource = Nothing
             Me.KTY81DataDataGridView.DataSource = Me.KTY81DataBindingSource
+            ' Mono leaves the combos unselected after the reset; each takes its list's current row.
+            Me.cmBRa.SelectedIndex = Me.RaDataSource.Position
+            Me.cmBRb.SelectedIndex = Me.RbDataSource.Position
+            Me.cmBRc.SelectedIndex = Me.RcDataSource.Position
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

@@ -12,20 +12,21 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    'Ra left at the shown -55 (RTyp 490), Rb 50 (1209) and Rc 100 (1696) picked.
     <Fact>
-    Public Sub CalculateGivesRlRsAndRp()
-        Using form As KTY81.MainForm = Open(Data(Sensor(1, "S"), Row(1, 0, 1000), Row(1, 50, 1500), Row(1, 100, 2100)))
-            Calculate(form, 0, 1, 2)
-            Assert.Equal(4500, CDbl(form.tbRl.Text), 6)
-            Assert.Equal(3750, CDbl(form.tbRs.Text), 6)
-            Assert.Equal(-22500, CDbl(form.tbRp.Text), 6)
+    Public Sub CalculateGivesRlRsAndRpWithRaAsShown()
+        Using form As KTY81.MainForm = Open(Shipped)
+            Calculate(form, 12, 17)
+            Assert.Equal(4227.56, CDbl(form.tbRl.Text), 2)
+            Assert.Equal(3888.08, CDbl(form.tbRs.Text), 2)
+            Assert.Equal(-48419, CDbl(form.tbRp.Text), 0)
         End Using
     End Sub
 
     <Fact>
     Public Sub RbMidwayGivesAnInfiniteRl()
         Using form As KTY81.MainForm = Open(Data(Sensor(1, "S"), Row(1, 0, 1000), Row(1, 50, 1500), Row(1, 100, 2000)))
-            Calculate(form, 0, 1, 2)
+            Calculate(form, 1, 2)
             Assert.True(Double.IsPositiveInfinity(CDbl(form.tbRl.Text)))
             Assert.Equal(5000, CDbl(form.tbRs.Text), 6)
             Assert.Equal(-5000, CDbl(form.tbRp.Text), 6)
@@ -35,7 +36,8 @@ Public Class MainFormTests
     'Ra 0, Rb 50, Rc 100 on the shipped sensor, then Draw.
     Private Function Drawn() As KTY81.MainForm
         Dim form As KTY81.MainForm = Open(Shipped)
-        Calculate(form, 6, 12, 17)
+        form.cmBRa.SelectedIndex = 6
+        Calculate(form, 12, 17)
         ShowTab(form, form.TabPage3)
         form.btDraw.PerformClick()
         Application.DoEvents()

@@ -50,10 +50,9 @@ Friend Module TestForm
         Return $"<KTY81Data><Temperature>{temperature}</Temperature>" & If(rtyp.HasValue, $"<RTyp>{rtyp}</RTyp>", "") & $"<ID>{id}</ID></KTY81Data>"
     End Function
 
-    'Picks Ra, Rb and Rc by their row index, types Vs 5 and Is 0.001 and clicks Calculate.
-    Sub Calculate(ByVal form As KTY81.MainForm, ByVal ra As Integer, ByVal rb As Integer, ByVal rc As Integer)
+    'Picks Rb and Rc by their row index, leaves Ra as it is, types Vs 5 and Is 0.001 and clicks Calculate.
+    Sub Calculate(ByVal form As KTY81.MainForm, ByVal rb As Integer, ByVal rc As Integer)
         ShowTab(form, form.TabPage2)
-        form.cmBRa.SelectedIndex = ra
         form.cmBRb.SelectedIndex = rb
         form.cmBRc.SelectedIndex = rc
         form.tbVs.Text = 5.ToString()
