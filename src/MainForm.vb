@@ -11,6 +11,9 @@ Public Class MainForm
     End Sub
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the grid's rows keep their position when another sensor's rows replace them,
+        ' and the grid fails on a position past the new rows' end: a refresh brings it back.
+        AddHandler Me.KTY81DataBindingSource.CurrencyManager.MetaDataChanged, Sub() If Me.KTY81DataBindingSource.Position >= Me.KTY81DataBindingSource.Count Then Me.KTY81DataBindingSource.CurrencyManager.Refresh()
         Try
             Me.KTYDataset.ReadXml("KTYData.xml")
             ' The child list follows the new rows only after a reset, and the grid maps its columns
@@ -25,6 +28,11 @@ Public Class MainForm
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
+    End Sub
+
+    Private Sub KTY81_XBindingSource_ListChanged(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs) Handles KTY81_XBindingSource.ListChanged
+        ' Mono's AddNew leaves the position where it was; .NET moves to the new row.
+        If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.KTY81_XBindingSource(e.NewIndex), DataRowView).IsNew Then Me.KTY81_XBindingSource.Position = e.NewIndex
     End Sub
 
     Private Sub btApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btApply.Click

@@ -11,6 +11,7 @@ Public Class DataTabTests
         Return ids
     End Function
 
+    'Back to S1 from S2's third row, past S1's end.
     <Fact>
     Public Sub NavigatorBrowsesEachSensorWithItsOwnRows()
         Using form As KTY81.MainForm = Open(twoSensors)
@@ -19,6 +20,7 @@ Public Class DataTabTests
             form.BindingNavigatorMoveNextItem.PerformClick()
             Assert.Equal("S2", form.NameTextBox.Text)
             Assert.Equal({2, 2, 2}, GridIds(form))
+            form.KTY81DataDataGridView.CurrentCell = form.KTY81DataDataGridView.Rows(2).Cells(1)
             form.BindingNavigatorMovePreviousItem.PerformClick()
             Assert.Equal("S1", form.NameTextBox.Text)
             Assert.Equal({1, 1}, GridIds(form))
@@ -51,11 +53,14 @@ Public Class DataTabTests
     Public Sub AddNewWithAnIdGivesANewSensor()
         Using form As KTY81.MainForm = Open(twoSensors)
             form.BindingNavigatorAddNewItem.PerformClick()
+            Assert.Equal("", form.NameTextBox.Text)
+            Assert.Empty(GridIds(form))
             Type(form.IDTextBox, "3")
             Type(form.NameTextBox, "S3")
             Apply(form)
+            Assert.Equal("S1", form.KTYDataset.KTY81_X.FindByID(1).Name)
             Assert.Equal("S3", form.KTYDataset.KTY81_X.FindByID(3).Name)
-            Assert.Equal("of 3", form.BindingNavigatorCountItem.Text)
+            Assert.Equal({"3", "of 3", "S3"}, {form.BindingNavigatorPositionItem.Text, form.BindingNavigatorCountItem.Text, form.NameTextBox.Text})
         End Using
     End Sub
 
