@@ -44,6 +44,12 @@ Public Class MainForm
 
     End Sub
 
+    Private Sub cmBR_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles cmBRa.KeyPress, cmBRb.KeyPress, cmBRc.KeyPress
+        ' Mono's edit box clears the selection on Return or Escape, though it still shows the item
+        ' picked in the open list: the key stops at the combo.
+        If e.KeyChar = ControlChars.Cr OrElse e.KeyChar = ChrW(Keys.Escape) Then e.Handled = True
+    End Sub
+
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub

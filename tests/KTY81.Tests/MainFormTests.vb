@@ -23,6 +23,22 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    'Down and Return in Rb's open list, sent as the keyboard's messages (key down, key down, the
+    'Return character), as a user picks with the keys.
+    <Fact>
+    Public Sub AnItemPickedWithTheKeysInTheOpenListIsSelected()
+        Using form As KTY81.MainForm = Open(Shipped)
+            ShowTab(form, form.TabPage2)
+            form.cmBRb.Focus()
+            form.cmBRb.DroppedDown = True
+            Dim keyMessage As MethodInfo = GetType(ComboBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+            For Each m As Message In {Message.Create(form.cmBRb.Handle, &H100, Keys.Down, 0), Message.Create(form.cmBRb.Handle, &H100, Keys.Return, 0), Message.Create(form.cmBRb.Handle, &H102, 13, 0)}
+                keyMessage.Invoke(form.cmBRb, {m})
+            Next
+            Assert.Equal(1, form.cmBRb.SelectedIndex)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RbMidwayGivesAnInfiniteRl()
         Using form As KTY81.MainForm = Open(Data(Sensor(1, "S"), Row(1, 0, 1000), Row(1, 50, 1500), Row(1, 100, 2000)))
