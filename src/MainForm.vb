@@ -35,6 +35,49 @@ Public Class MainForm
         If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.KTY81_XBindingSource(e.NewIndex), DataRowView).IsNew Then Me.KTY81_XBindingSource.Position = e.NewIndex
     End Sub
 
+    ' Under Mono the grid adds a row of its own as soon as its new-row line becomes current, loses
+    ' count of it and fails once the line is left or typed into; it adds none while the rows allow
+    ' no new one. So its add is held off, and the line is backed by a row that neither the grid
+    ' nor its currency manager hears of, kept once it has a Temperature.
+    Private pendingRow As DataRowView
+
+    Private Sub Quietly(ByVal action As Action)
+        Me.KTY81DataBindingSource.RaiseListChangedEvents = False
+        action()
+        Me.KTY81DataBindingSource.RaiseListChangedEvents = True
+    End Sub
+
+    ' Until the click or key has been handled; quietly, so that the grid does not reset.
+    Private Sub HoldOffAdd()
+        Quietly(Sub() Me.KTY81DataBindingSource.AllowNew = False)
+        Me.BeginInvoke(New MethodInvoker(Sub() Quietly(Sub() Me.KTY81DataBindingSource.AllowNew = True)))
+    End Sub
+
+    Private Sub KTY81DataDataGridView_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles KTY81DataDataGridView.RowEnter
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse e.RowIndex <> Me.KTY81DataDataGridView.RowCount - 1 Then Return
+        HoldOffAdd()
+        ' Following the position may have moved the current cell off the line.
+        If Me.KTY81DataDataGridView.CurrentCellAddress.Y <> e.RowIndex Then Me.KTY81DataDataGridView.CurrentCell = Me.KTY81DataDataGridView(e.ColumnIndex, e.RowIndex)
+        If pendingRow Is Nothing Then Quietly(Sub() pendingRow = CType(Me.KTY81DataBindingSource.List, DataView).AddNew())
+    End Sub
+
+    Private Sub KTY81DataDataGridView_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles KTY81DataDataGridView.RowLeave
+        If pendingRow Is Nothing OrElse e.RowIndex <> Me.KTY81DataDataGridView.RowCount - 1 Then Return
+        Quietly(AddressOf pendingRow.CancelEdit)
+        pendingRow = Nothing
+    End Sub
+
+    Private Sub KTY81DataDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles KTY81DataDataGridView.CellEndEdit
+        If pendingRow Is Nothing Then Return
+        ' Without a Temperature the line stays the new-row line.
+        If IsDBNull(pendingRow("Temperature")) Then
+            HoldOffAdd()
+        Else
+            Quietly(AddressOf pendingRow.EndEdit)
+            pendingRow = Nothing
+        End If
+    End Sub
+
     Private Sub btApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btApply.Click
         ' Commits the bound text boxes to the current row only; nothing reaches disk until Save.
         Me.KTY81_XBindingSource.EndEdit()

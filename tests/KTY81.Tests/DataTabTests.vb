@@ -64,6 +64,24 @@ Public Class DataTabTests
         End Using
     End Sub
 
+    'Temperature typed into the new-row line's editing control, then another row clicked.
+    <Fact>
+    Public Sub ARowTypedIntoTheNewRowLineIsAddedToTheShownSensor()
+        Using form As KTY81.MainForm = Open(twoSensors)
+            form.BindingNavigatorMoveNextItem.PerformClick()
+            Dim grid As DataGridView = form.KTY81DataDataGridView
+            grid.Focus()
+            grid.CurrentCell = grid(1, grid.NewRowIndex)
+            Application.DoEvents()
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "30"
+            grid.CurrentCell = grid(1, 0)
+            Application.DoEvents()
+            Assert.Equal(2, form.KTYDataset.KTY81Data.Select("Temperature = 30").Single()("ID"))
+            Assert.Equal({2, 2, 2, 2}, GridIds(form))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub DeleteRemovesTheSensorWithItsRows()
         Using form As KTY81.MainForm = Open(twoSensors)
