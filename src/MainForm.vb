@@ -14,6 +14,8 @@ Public Class MainForm
         ' Under Mono the grid's rows keep their position when another sensor's rows replace them,
         ' and the grid fails on a position past the new rows' end: a refresh brings it back.
         AddHandler Me.KTY81DataBindingSource.CurrencyManager.MetaDataChanged, Sub() If Me.KTY81DataBindingSource.Position >= Me.KTY81DataBindingSource.Count Then Me.KTY81DataBindingSource.CurrencyManager.Refresh()
+        AddHandler Me.KTYDataset.KTY81Data.RowDeleting, AddressOf KTY81Data_RowDeleting
+        AddHandler Me.KTYDataset.KTY81Data.RowDeleted, AddressOf KTY81Data_RowDeleted
         Try
             Me.KTYDataset.ReadXml("KTYData.xml")
             ' The child list follows the new rows only after a reset, and the grid maps its columns
@@ -21,10 +23,6 @@ Public Class MainForm
             Me.KTY81_XBindingSource.ResetBindings(False)
             Me.KTY81DataDataGridView.DataSource = Nothing
             Me.KTY81DataDataGridView.DataSource = Me.KTY81DataBindingSource
-            ' Mono leaves the combos unselected after the reset; each takes its list's current row.
-            Me.cmBRa.SelectedIndex = Me.RaDataSource.Position
-            Me.cmBRb.SelectedIndex = Me.RbDataSource.Position
-            Me.cmBRc.SelectedIndex = Me.RcDataSource.Position
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
@@ -81,6 +79,32 @@ Public Class MainForm
     Private Sub btApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btApply.Click
         ' Commits the bound text boxes to the current row only; nothing reaches disk until Save.
         Me.KTY81_XBindingSource.EndEdit()
+    End Sub
+
+    Private Sub RDataSource_ListChanged(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs) Handles RaDataSource.ListChanged, RbDataSource.ListChanged, RcDataSource.ListChanged
+        ' Mono leaves a combo unselected when its list changes, though it still shows its item;
+        ' it takes its list's current row again.
+        For Each combo As ComboBox In {cmBRa, cmBRb, cmBRc}
+            If combo.DataSource Is sender Then combo.SelectedIndex = CType(sender, BindingSource).Position
+        Next
+    End Sub
+
+    ' Mono moves a list onto the place of a row deleted before its current row while the combo's
+    ' items still hold that row, which the combo then fails to show. So each list stands on its
+    ' first row while a row is deleted, and then goes back to its row, or to the next one.
+    Private Sub KTY81Data_RowDeleting(ByVal sender As Object, ByVal e As DataRowChangeEventArgs)
+        For Each combo As ComboBox In {cmBRa, cmBRb, cmBRc}
+            Dim list As BindingSource = combo.DataSource
+            Dim deleted As Integer = list.List.Cast(Of DataRowView)().TakeWhile(Function(view) view.Row IsNot e.Row).Count()
+            combo.Tag = If(deleted < list.Position, list.Position - 1, list.Position)
+            list.Position = 0
+        Next
+    End Sub
+
+    Private Sub KTY81Data_RowDeleted(ByVal sender As Object, ByVal e As DataRowChangeEventArgs)
+        For Each combo As ComboBox In {cmBRa, cmBRb, cmBRc}
+            combo.SelectedIndex = Math.Min(CInt(combo.Tag), combo.Items.Count - 1)
+        Next
     End Sub
 
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmBRc.SelectedIndexChanged

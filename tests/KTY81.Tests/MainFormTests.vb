@@ -23,6 +23,20 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    'Rb 50 and Rc 100 picked, then the row -40 deleted as the grid's Delete key deletes it: Ra keeps
+    'the shown -55, and Rb and Rc their rows.
+    <Fact>
+    Public Sub CalculateAfterARowIsDeletedKeepsEachCombosRow()
+        Using form As KTY81.MainForm = Open(Shipped)
+            form.cmBRb.SelectedIndex = 12
+            form.cmBRc.SelectedIndex = 17
+            form.KTY81DataDataGridView.Rows(2).Selected = True
+            GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.KTY81DataDataGridView, {Keys.Delete})
+            Calculate(form, form.cmBRb.SelectedIndex, form.cmBRc.SelectedIndex)
+            Assert.Equal(4227.56, CDbl(form.tbRl.Text), 2)
+        End Using
+    End Sub
+
     'Down and Return in Rb's open list, sent as the keyboard's messages (key down, key down, the
     'Return character), as a user picks with the keys.
     <Fact>
