@@ -176,8 +176,7 @@ Public Class MainForm
         t.Columns.Add("Rcalc")
         t.Columns.Add("RLin")
 
-        ' Any failure is swallowed, so the table returned may hold only the rows added so far, or
-        ' none at all.
+        ' Any failure is shown, and no table is returned.
         Try
 
 
@@ -196,7 +195,8 @@ Public Class MainForm
                 t.Rows.Add(r)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Return Nothing
         End Try
         Return result
     End Function
@@ -237,7 +237,8 @@ Public Class MainForm
                 t.Rows.Add(r)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Return Nothing
         End Try
         Return result
     End Function
@@ -266,10 +267,12 @@ Public Class MainForm
         RowCount = tmpValue - FirstValue
 
         ' Example: first 1000, last 2000, 11 rows, all multiples of 10: Divider = CInt(1000 / 10)
-        ' = 100 and BaseValue = 1050. Row 0 gets 1000, row 1 gets 1050, row 2 gets 1150. If only
-        ' one row is on the 10 grid, the divisor is zero and CInt overflows.
-        Divider = CInt(RowCount / (TempCount - OddCount - 1))
-        BaseValue = CInt(Divider / 2) + FirstValue
+        ' = 100 and BaseValue = 1100. Row 0 gets 1000, row 1 gets 1100, row 2 gets 1200. A first
+        ' row off the 10 grid (-55) is half a step from the next one. If the first row is the only
+        ' one on the 10 grid, the divisor is zero and CInt overflows.
+        Dim FirstStep As Double = If(CInt(ds.Tables(TableName).Rows(0).Item("Temperature")) Mod 10 = 0, 1, 0.5)
+        Divider = CInt(RowCount / (TempCount - OddCount - FirstStep))
+        BaseValue = CInt(Divider * FirstStep) + FirstValue
         ds.Tables(TableName).Rows(0).Item(ResultName) = FirstValue
         For i As Integer = 1 To ds.Tables(TableName).Rows.Count - 1
             tmpTemp = CInt(ds.Tables(TableName).Rows(i).Item("Temperature")) Mod 10
@@ -336,6 +339,7 @@ Public Class MainForm
 
         Dim PlotRc As New NPlot.LinePlot
         Dim DsRc As DataSet = GetDrawDataRl()
+        If DsRc Is Nothing Then Return
         PlotRc.DataSource = DsRc
         PlotRc.DataMember = "Werte"
         PlotRc.Color() = Color.Red
@@ -350,6 +354,7 @@ Public Class MainForm
         PlotRcLin.OrdinateData = "RLin"
         Dim PlotRsRp As New NPlot.LinePlot
         Dim DsRsRp As DataSet = GetDrawDataRsRp()
+        If DsRsRp Is Nothing Then Return
         PlotRsRp.DataSource = DsRsRp
         PlotRsRp.DataMember = "Werte"
         PlotRsRp.Color() = Color.Green

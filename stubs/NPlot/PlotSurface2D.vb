@@ -42,6 +42,7 @@ Namespace Windows
             YAxis1 = Nothing
             PhysicalXAxis1Cache = Nothing
             PhysicalYAxis1Cache = Nothing
+            PlotArea = Rectangle.Empty
         End Sub
 
         'Keeps the drawable; the axes grow to span every line plot's data.

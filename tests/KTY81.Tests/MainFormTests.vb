@@ -108,8 +108,9 @@ Public Class MainFormTests
         End Using
     End Sub
 
-    'A straight line rising one step of (2211 - 490) / 20 per 10 degrees, midway at 25,
-    'shifted through Rb's 1209 at 50.
+    'A straight line rising one step of (2211 - 490) / 20.5 per 10 degrees, -55 being half a step
+    'from -50, midway at 25, shifted through Rb's 1209 at 50. A table that starts on the 10 grid
+    'rises a whole step from its first row, so a straight table is its own line.
     <Fact>
     Public Sub RLinRisesInEqualStepsThroughRb()
         Using form As KTY81.MainForm = Drawn()
@@ -117,19 +118,27 @@ Public Class MainFormTests
             For Each r As KTY81.DataSet1.KTY81DataRow In form.KTYDataset.KTY81Data
                 rlin(r.Temperature) = r.RLin
             Next
-            Assert.Equal({306, 349, 951, 994, 1037, 1209, 2069}, {rlin(-55), rlin(-50), rlin(20), rlin(25), rlin(30), rlin(50), rlin(150)})
+            Assert.Equal({327, 369, 957, 999, 1041, 1209, 2049}, {rlin(-55), rlin(-50), rlin(20), rlin(25), rlin(30), rlin(50), rlin(150)})
+        End Using
+        Using form As KTY81.MainForm = Open(Data(Sensor(1, "S"), Row(1, 0, 1000), Row(1, 10, 1100), Row(1, 20, 1200), Row(1, 30, 1300)))
+            Calculate(form, 1, 3)
+            ShowTab(form, form.TabPage3)
+            form.btDraw.PerformClick()
+            Assert.Equal({1000, 1100, 1200, 1300}, From r As KTY81.DataSet1.KTY81DataRow In form.KTYDataset.KTY81Data Select r.RLin)
         End Using
     End Sub
 
-    'The draw data stop at the first failure and keep the rows before it.
+    'Draw before Calculate, and Draw with Vs emptied after it, each show their failure and draw nothing.
     <Fact>
-    Public Sub DrawDataSwallowFailures()
-        Using form As KTY81.MainForm = Open(Data(Sensor(1, "S"), Row(1, 0, 1000), Row(1, 10, Nothing), Row(1, 20, 1200)))
-            form.tbRl.Text = ""
-            Assert.Equal(0, CType(CallPrivate(form, "GetDrawDataRl"), DataSet).Tables("Werte").Rows.Count)
-            form.tbRl.Text = "4500"
-            Assert.Equal(1, CType(CallPrivate(form, "GetDrawDataRl"), DataSet).Tables("Werte").Rows.Count)
-            Assert.Equal(0, CType(CallPrivate(form, "GetDrawDataRsRp"), DataSet).Tables("Werte").Rows.Count)
+    Public Sub DrawShowsAFailureAndKeepsTheProgramUp()
+        Using form As KTY81.MainForm = Open(Shipped)
+            ShowTab(form, form.TabPage3)
+            Assert.Equal(1, MessagesShown(AddressOf form.btDraw.PerformClick))
+            Calculate(form, 12, 17)
+            form.tbVs.Text = ""
+            ShowTab(form, form.TabPage3)
+            Assert.Equal(1, MessagesShown(AddressOf form.btDraw.PerformClick))
+            Assert.Null(form.PlotSurface2D1.XAxis1)
         End Using
     End Sub
 End Class

@@ -45,9 +45,8 @@ Friend Module TestForm
         Return $"<KTY81_X><Name>{name}</Name><ID>{id}</ID></KTY81_X>"
     End Function
 
-    'A table row; rtyp Nothing leaves RTyp empty.
-    Function Row(ByVal id As Integer, ByVal temperature As Integer, ByVal rtyp As Integer?) As String
-        Return $"<KTY81Data><Temperature>{temperature}</Temperature>" & If(rtyp.HasValue, $"<RTyp>{rtyp}</RTyp>", "") & $"<ID>{id}</ID></KTY81Data>"
+    Function Row(ByVal id As Integer, ByVal temperature As Integer, ByVal rtyp As Integer) As String
+        Return $"<KTY81Data><Temperature>{temperature}</Temperature><RTyp>{rtyp}</RTyp><ID>{id}</ID></KTY81Data>"
     End Function
 
     'Picks Rb and Rc by their row index, leaves Ra as it is, types Vs 5 and Is 0.001 and clicks Calculate.
@@ -60,7 +59,18 @@ Friend Module TestForm
         form.btCalculate.PerformClick()
     End Sub
 
-    Function CallPrivate(ByVal form As KTY81.MainForm, ByVal name As String) As Object
-        Return GetType(KTY81.MainForm).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+    'Takes a step and closes each message box that it shows; gives back how many it showed.
+    Function MessagesShown(ByVal stepTaken As Action) As Integer
+        Dim shown As Integer
+        Using closer As New Timer With {.Interval = 50, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            shown += 1
+                                            box.Close()
+                                        Next
+                                    End Sub
+            stepTaken()
+        End Using
+        Return shown
     End Function
 End Module
