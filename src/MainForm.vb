@@ -107,7 +107,7 @@ Public Class MainForm
         Next
     End Sub
 
-    Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmBRc.SelectedIndexChanged
+    Private Sub cmBRc_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmBRc.SelectedIndexChanged
 
     End Sub
 
@@ -125,7 +125,7 @@ Public Class MainForm
 
     End Sub
 
-    Private Sub TextBox2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbRs.TextChanged
+    Private Sub tbRs_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbRs.TextChanged
 
     End Sub
 
@@ -312,7 +312,7 @@ Public Class MainForm
 
 
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btDraw.Click
+    Private Sub btDraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btDraw.Click
 
         PlotSurface2D1.Clear()
         PlotSurface2D1.AddInteraction(New NPlot.Windows.PlotSurface2D.Interactions.VerticalGuideline())
