@@ -244,16 +244,16 @@ Public Class MainForm
     End Function
 
     'Fills the RLin Column of the selected Dataset
-    Private Sub CalculateRLin(ByVal ds As DataSet, ByVal TableName As String, ByVal ValueName As String, ByVal ResultName As String, Optional ByVal Paralell As Boolean = False)
+    Private Sub CalculateRLin(ByVal ds As DataSet, ByVal TableName As String, ByVal ValueName As String, ByVal ResultName As String, Optional ByVal Parallel As Boolean = False)
         ' Builds a straight line from the first row's value up through the table, rising one step
         ' for each row whose temperature is a multiple of 10. Rows between those (temperature Mod
         ' 10 <> 0) take the midpoint of the step around them. The table needs at least one row, or
         ' Rows(0) throws.
         Dim OddCount As Integer
-        Dim Divider, BaseValue As Integer
-        Dim RowCount As Integer
+        Dim StepSize, BaseValue As Integer
+        Dim Gap As Integer
         Dim TempCount As Integer = ds.Tables(TableName).Rows.Count
-        Dim tmpTemp, FirstValue, tmpValue As Integer
+        Dim tmpTemp, FirstValue, LastValue As Integer
 
         For Each row As DataRow In ds.Tables(TableName).Rows
             tmpTemp = CInt(row.Item("Temperature")) Mod 10
@@ -263,48 +263,48 @@ Public Class MainForm
         Next
         tmpTemp = 0
         FirstValue = CInt(ds.Tables(TableName).Rows(0).Item(ValueName))
-        tmpValue = CInt(ds.Tables(TableName).Rows(TempCount - 1).Item(ValueName))
-        RowCount = tmpValue - FirstValue
+        LastValue = CInt(ds.Tables(TableName).Rows(TempCount - 1).Item(ValueName))
+        Gap = LastValue - FirstValue
 
-        ' Example: first 1000, last 2000, 11 rows, all multiples of 10: Divider = CInt(1000 / 10)
+        ' Example: first 1000, last 2000, 11 rows, all multiples of 10: StepSize = CInt(1000 / 10)
         ' = 100 and BaseValue = 1100. Row 0 gets 1000, row 1 gets 1100, row 2 gets 1200. A first
         ' row off the 10 grid (-55) is half a step from the next one. If the first row is the only
         ' one on the 10 grid, the divisor is zero and CInt overflows.
         Dim FirstStep As Double = If(CInt(ds.Tables(TableName).Rows(0).Item("Temperature")) Mod 10 = 0, 1, 0.5)
-        Divider = CInt(RowCount / (TempCount - OddCount - FirstStep))
-        BaseValue = CInt(Divider * FirstStep) + FirstValue
+        StepSize = CInt(Gap / (TempCount - OddCount - FirstStep))
+        BaseValue = CInt(StepSize * FirstStep) + FirstValue
         ds.Tables(TableName).Rows(0).Item(ResultName) = FirstValue
         For i As Integer = 1 To ds.Tables(TableName).Rows.Count - 1
             tmpTemp = CInt(ds.Tables(TableName).Rows(i).Item("Temperature")) Mod 10
             If tmpTemp = 0 Then
                 ds.Tables(TableName).Rows(i).Item(ResultName) = BaseValue
-                BaseValue = BaseValue + Divider
+                BaseValue = BaseValue + StepSize
             Else
-                ds.Tables(TableName).Rows(i).Item(ResultName) = BaseValue - CInt(Divider / 2)
+                ds.Tables(TableName).Rows(i).Item(ResultName) = BaseValue - CInt(StepSize / 2)
             End If
 
         Next
         ' Shifts the whole line by the gap at the row whose temperature equals cmBRb.Text, so the
-        ' line passes through the Rb point. If no row matches, RowCount keeps last minus first
+        ' line passes through the Rb point. If no row matches, Gap keeps last minus first
         ' from above.
-        If Paralell Then
+        If Parallel Then
             For Each row As DataRow In ds.Tables(TableName).Rows
                 tmpTemp = CInt(row.Item("Temperature"))
                 If tmpTemp = CInt(cmBRb.Text) Then
-                    RowCount = CInt(row.Item(ValueName)) - CInt(row.Item(ResultName))
+                    Gap = CInt(row.Item(ValueName)) - CInt(row.Item(ResultName))
                     Exit For
                 End If
 
             Next
             tmpTemp = 0
             FirstValue = CInt(ds.Tables(TableName).Rows(0).Item(ValueName))
-            ds.Tables(TableName).Rows(0).Item(ResultName) = FirstValue + RowCount
+            ds.Tables(TableName).Rows(0).Item(ResultName) = FirstValue + Gap
             For i As Integer = 1 To ds.Tables(TableName).Rows.Count - 1
                 tmpTemp = CInt(ds.Tables(TableName).Rows(i).Item("Temperature")) Mod 10
                 If tmpTemp = 0 Then
-                    ds.Tables(TableName).Rows(i).Item(ResultName) = RowCount + CInt(ds.Tables(TableName).Rows(i).Item(ResultName))
+                    ds.Tables(TableName).Rows(i).Item(ResultName) = Gap + CInt(ds.Tables(TableName).Rows(i).Item(ResultName))
                 Else
-                    ds.Tables(TableName).Rows(i).Item(ResultName) = RowCount + CInt(ds.Tables(TableName).Rows(i).Item(ResultName))
+                    ds.Tables(TableName).Rows(i).Item(ResultName) = Gap + CInt(ds.Tables(TableName).Rows(i).Item(ResultName))
                 End If
 
             Next
