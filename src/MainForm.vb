@@ -218,15 +218,12 @@ Public Class MainForm
             Dim index As Integer
             Dim r As DataRow
             Dim irt, req, vrp As Double
-            temp = CDbl(CType(cmBRb.SelectedItem, DataRowView).Item("RTyp"))
-            req = 1 / (1 / temp + 1 / rp)
+            Dim rb As Double = CType(cmBRb.SelectedItem, DataRowView).Item("RTyp")
+            req = 1 / (1 / rb + 1 / rp)
             irt = VS / (rs + req)
             ' Scale factor that maps the voltage at the Rb temperature onto Rb's RTyp. Example: Vs
             ' 5, Rs 1000, Rp 1000, Rb 1000: req 500, irt 1/300, V 1.667, vrp 600.
-            vrp = temp / (irt * req)
-            temp = 0
-            irt = 0
-            req = 0
+            vrp = rb / (irt * req)
             For index = 0 To KTYDataset.KTY81Data.Rows.Count - 1
                 temp = CInt(KTYDataset.KTY81Data.Rows(index)("Temperature"))
                 req = 1 / (1 / (CInt(KTYDataset.KTY81Data.Rows(index)("RTyp"))) + 1 / rp)
@@ -261,7 +258,6 @@ Public Class MainForm
                 OddCount = OddCount + 1
             End If
         Next
-        tmpTemp = 0
         FirstValue = CInt(ds.Tables(TableName).Rows(0).Item(ValueName))
         LastValue = CInt(ds.Tables(TableName).Rows(TempCount - 1).Item(ValueName))
         Gap = LastValue - FirstValue
@@ -296,17 +292,10 @@ Public Class MainForm
                 End If
 
             Next
-            tmpTemp = 0
             FirstValue = CInt(ds.Tables(TableName).Rows(0).Item(ValueName))
             ds.Tables(TableName).Rows(0).Item(ResultName) = FirstValue + Gap
             For i As Integer = 1 To ds.Tables(TableName).Rows.Count - 1
-                tmpTemp = CInt(ds.Tables(TableName).Rows(i).Item("Temperature")) Mod 10
-                If tmpTemp = 0 Then
-                    ds.Tables(TableName).Rows(i).Item(ResultName) = Gap + CInt(ds.Tables(TableName).Rows(i).Item(ResultName))
-                Else
-                    ds.Tables(TableName).Rows(i).Item(ResultName) = Gap + CInt(ds.Tables(TableName).Rows(i).Item(ResultName))
-                End If
-
+                ds.Tables(TableName).Rows(i).Item(ResultName) = Gap + CInt(ds.Tables(TableName).Rows(i).Item(ResultName))
             Next
         End If
 
