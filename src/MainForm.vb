@@ -316,7 +316,7 @@ Public Class MainForm
         PlotRtyp.DataMember = "KTY81Data"
         PlotRtyp.AbscissaData = "Temperature"
         PlotRtyp.OrdinateData = "Rtyp"
-        PlotRtyp.Color() = Color.Yellow
+        PlotRtyp.Color = Color.Yellow
         ' RLin is written into KTYDataset's own table, not into a copy.
         CalculateRLin(KTYDataset, "KTY81Data", "RTyp", "RLin", True)
         Dim PlotRlin As New NPlot.LinePlot
@@ -324,21 +324,21 @@ Public Class MainForm
         PlotRlin.DataMember = "KTY81Data"
         PlotRlin.AbscissaData = "Temperature"
         PlotRlin.OrdinateData = "RLin"
-        PlotRlin.Color() = Color.Black
+        PlotRlin.Color = Color.Black
 
         Dim PlotRc As New NPlot.LinePlot
         Dim DsRc As DataSet = GetDrawDataRl()
         If DsRc Is Nothing Then Return
         PlotRc.DataSource = DsRc
         PlotRc.DataMember = "Werte"
-        PlotRc.Color() = Color.Red
+        PlotRc.Color = Color.Red
         PlotRc.AbscissaData = "Temperature"
         PlotRc.OrdinateData = "Rcalc"
         Dim PlotRcLin As New NPlot.LinePlot
         CalculateRLin(DsRc, "Werte", "Rcalc", "RLin", True)
         PlotRcLin.DataSource = DsRc
         PlotRcLin.DataMember = "Werte"
-        PlotRcLin.Color() = Color.Black
+        PlotRcLin.Color = Color.Black
         PlotRcLin.AbscissaData = "Temperature"
         PlotRcLin.OrdinateData = "RLin"
         Dim PlotRsRp As New NPlot.LinePlot
@@ -346,7 +346,7 @@ Public Class MainForm
         If DsRsRp Is Nothing Then Return
         PlotRsRp.DataSource = DsRsRp
         PlotRsRp.DataMember = "Werte"
-        PlotRsRp.Color() = Color.Green
+        PlotRsRp.Color = Color.Green
         PlotRsRp.AbscissaData = "Temperature"
         PlotRsRp.OrdinateData = "Rcalc"
 
@@ -354,7 +354,7 @@ Public Class MainForm
         CalculateRLin(DsRsRp, "Werte", "Rcalc", "RLin", True)
         PlotRsRpLin.DataSource = DsRsRp
         PlotRsRpLin.DataMember = "Werte"
-        PlotRsRpLin.Color() = Color.Black
+        PlotRsRpLin.Color = Color.Black
         PlotRsRpLin.AbscissaData = "Temperature"
         PlotRsRpLin.OrdinateData = "RLin"
         PlotSurface2D1.Add(PlotRtyp)
@@ -366,8 +366,8 @@ Public Class MainForm
 
         ' YAxis1 is Nothing until a plot is added, so these settings must follow the Add calls.
         Me.PlotSurface2D1.YAxis1.FlipTicksLabel = True
-        PlotSurface2D1.PlotBackColor() = Color.DarkBlue
-        PlotSurface2D1.BackColor() = Color.Black
+        PlotSurface2D1.PlotBackColor = Color.DarkBlue
+        PlotSurface2D1.BackColor = Color.Black
         PlotSurface2D1.XAxis1.Color = Color.White
         PlotSurface2D1.YAxis1.Color = Color.White
         PlotSurface2D1.Refresh()
